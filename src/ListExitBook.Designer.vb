@@ -1,0 +1,57 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ListExitBook
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.CrystalReportViewer1 = New CrystalDecisions.Windows.Forms.CrystalReportViewer
+        Me.CrystalReportListExitBook1 = New library_VB.CrystalReportListExitBook
+        Me.SendBookStudentTableAdapter1 = New library_VB.ProjectLibraryDataSetTableAdapters.SendBookStudentTableAdapter
+        Me.SuspendLayout()
+        '
+        'CrystalReportViewer1
+        '
+        Me.CrystalReportViewer1.ActiveViewIndex = 0
+        Me.CrystalReportViewer1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.CrystalReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CrystalReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.CrystalReportViewer1.Name = "CrystalReportViewer1"
+        Me.CrystalReportViewer1.ReportSource = Me.CrystalReportListExitBook1
+        Me.CrystalReportViewer1.Size = New System.Drawing.Size(1028, 746)
+        Me.CrystalReportViewer1.TabIndex = 0
+        '
+        'SendBookStudentTableAdapter1
+        '
+        Me.SendBookStudentTableAdapter1.ClearBeforeFill = True
+        '
+        'ListExitBook
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1028, 746)
+        Me.Controls.Add(Me.CrystalReportViewer1)
+        Me.Name = "ListExitBook"
+        Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.Text = "لیست کتاب های خارج شده"
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents CrystalReportViewer1 As CrystalDecisions.Windows.Forms.CrystalReportViewer
+    Friend WithEvents CrystalReportListExitBook1 As library_VB.CrystalReportListExitBook
+    Friend WithEvents SendBookStudentTableAdapter1 As library_VB.ProjectLibraryDataSetTableAdapters.SendBookStudentTableAdapter
+End Class
