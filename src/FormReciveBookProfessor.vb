@@ -6,7 +6,7 @@ Public Class FormReciveBookProfessor
     ''' One connection is shared by every method here, and each opens and closes it around its own
     ''' call.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
     Dim Pid As String = ""

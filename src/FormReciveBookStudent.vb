@@ -4,7 +4,7 @@ Public Class FormReciveBookStudent
     ''' This one connection is shared by every method here. Each method opens it and closes it
     ''' itself, so calls must not overlap.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
     Dim Pid As String = ""

@@ -10,7 +10,7 @@ Public Class FormSendBookProfessor
     ''' One connection is shared by every method here. Each method opens it and closes it again, so
     ''' it must be closed before any other method runs.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
     Dim Pid As String = ""

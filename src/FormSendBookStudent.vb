@@ -5,7 +5,7 @@ Public Class FormSendBookStudent
     ''' One connection serves every method. Each method opens it and must leave it closed, because
     ''' calling Open on an already open connection throws.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
 #End Region

@@ -10,7 +10,7 @@ Public Class GroupBook
     ''' One connection is shared by every function below, each opening and closing it around its own
     ''' call.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
     ''' <summary>

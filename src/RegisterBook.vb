@@ -13,7 +13,7 @@ Public Partial Class RegisterBook
     ''' This one connection is shared by every procedure call on the form. Each call opens it and
     ''' closes it again, so it must be closed on entry, or Open throws.
     ''' </summary>
-    Dim ObjConnection As New SqlClient.SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlClient.SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlClient.SqlCommand
 

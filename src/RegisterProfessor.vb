@@ -6,7 +6,7 @@ Public Partial Class RegisterProfessor
     ''' One connection is shared by every method here. Each call opens and then closes it, so two
     ''' calls must never overlap.
     ''' </summary>
-    Private ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Private ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Private ObjTable As DataTable
     Private ObjCommand As New SqlCommand
     ''' <summary>

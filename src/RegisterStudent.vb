@@ -9,7 +9,7 @@ Public Class RegisterStudent
   ''' One connection is shared by every procedure call, and each call opens and closes it. A call
   ''' that fails between Open and Close, without a Finally, leaves it open for the next call.
   ''' </summary>
-  Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+  Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
 
   Dim ObjTable As DataTable
   Dim ObjCommand As New SqlCommand

@@ -5,7 +5,7 @@ Public Class ReservationBook
     ''' already open.
     ''' </summary>
     Dim ObjConnection As New SqlClient.SqlConnection _
-        ("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+        (My.Settings.ProjectLibraryConnectionString)
     ''' <summary>
     ''' Holds the result of the most recent lookup. Each lookup replaces it with a new table.
     ''' </summary>

@@ -3,10 +3,9 @@ Imports System.Data.SqlClient
 Public Class SearchProfessort
 
     ''' <summary>
-    ''' One connection per form instance, attaching ProjectLibrary.mdf from the DataDirectory
-    ''' folder.
+    ''' One connection per form instance, on the ProjectLibraryConnectionString setting.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand
 

@@ -2,9 +2,9 @@ Imports System.Data.SqlClient
 Public Class SearchStudent
 
     ''' <summary>
-    ''' The database file is attached from the application's data directory as a user instance.
+    ''' The connection string is the ProjectLibraryConnectionString setting.
     ''' </summary>
-    Dim ObjConnection As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True") 'ارتباط با بانک اطلاعاتی طریق کلاس
+    Dim ObjConnection As New SqlConnection(My.Settings.ProjectLibraryConnectionString) 'ارتباط با بانک اطلاعاتی طریق کلاس
     Dim ObjTable As DataTable
     Dim ObjCommand As New SqlCommand 'ایجاد آبجکت از کلاس اس کیو ال کامند
     Dim Pid As String = "" 'ایجاد یک متغیر سراسری

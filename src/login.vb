@@ -6,7 +6,7 @@ Public Class login
 #Region "Variables"
 
     'انجام دستورات پایگاه داده
-    Dim ObjConnection As SqlConnection = New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+    Dim ObjConnection As SqlConnection = New SqlConnection(My.Settings.ProjectLibraryConnectionString)
     Dim ObjTable As DataTable
     Dim ObjCommand As SqlCommand = New SqlCommand
 
@@ -43,11 +43,12 @@ Public Class login
             ' Fill opens and closes the connection itself when it is closed, so it works after
             ' Close.
             da.Fill(ObjTable)
-            ' No row from the procedure means no matching user; any row counts as success and
-            ' closes this form.
+            ' No row from the procedure means no matching user; any row counts as success, opens
+            ' the main window and closes this form.
             If ObjTable.Rows.Count = 0 Then
                 MessageBox.Show("رمز عبور یا نام کاربری شما اشتباه است", "هشدار")
             Else
+                ExitForm.Show()
                 Me.Close()
             End If
             ' Both fields are cleared after every attempt, matched or not.

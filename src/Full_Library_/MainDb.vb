@@ -6,7 +6,7 @@ Namespace Full_Library_
     Class MainDb
 
 #Region "Variables"
-        Dim Cn As New SqlConnection("Data Source=.\SQLEXPRESS;AttachDbFilename=|DataDirectory|\ProjectLibrary.mdf;Integrated Security=True;User Instance=True")
+        Dim Cn As New SqlConnection(My.Settings.ProjectLibraryConnectionString)
         Public ErrorMessage As String
         Public ErrorCode As String
 

@@ -1,0 +1,3 @@
+Public Class CrystalReport1
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

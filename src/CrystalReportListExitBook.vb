@@ -1,0 +1,3 @@
+Public Class CrystalReportListExitBook
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

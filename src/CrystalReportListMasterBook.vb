@@ -1,0 +1,3 @@
+Public Class CrystalReportListMasterBook
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

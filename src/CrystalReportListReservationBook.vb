@@ -1,0 +1,3 @@
+Public Class CrystalReportListReservationBook
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class
