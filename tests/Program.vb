@@ -24,6 +24,7 @@ Module Program
         Starter.Stop()
         Try
             Await StartupTests.Run()
+            Await LoginTests.Run()
         Catch ex As Exception
             Check("the tests ran to their end", False, ex.ToString())
         End Try
