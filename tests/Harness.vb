@@ -36,12 +36,22 @@ Module Harness
     ''' <summary>The shown screen of that name, once it is up; Nothing if it does not come.</summary>
     Public Async Function WaitForm(ByVal name As String) As Task(Of Form)
         Await Until(Function() Shown(name) IsNot Nothing)
+        If Shown(name) IsNot Nothing Then Screens.Add(Shown(name))
         Return Shown(name)
     End Function
+
+    ''' <summary>
+    ''' Every screen the tests saw, disposed at the end: Mono's finalizer of a screen left to it
+    ''' at exit fails once the drawing library has shut down.
+    ''' </summary>
+    Public ReadOnly Screens As New HashSet(Of Form)
 
     Public Function Box(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)
     End Function
+
+    ''' <summary>The last press or double-click, done once its handler has returned.</summary>
+    Private Pending As IAsyncResult
 
     Public Sub Type(ByVal f As Form, ByVal name As String, ByVal text As String)
         Box(f, name).Text = text
@@ -53,14 +63,14 @@ Module Harness
     ''' </summary>
     Public Sub Press(ByVal f As Form, ByVal name As String)
         Dim b As Button = CType(Box(f, name), Button)
-        f.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
+        Pending = f.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
     End Sub
 
     ''' <summary>
-    ''' The text of the message box that comes up, closed by the script as the user's OK; Nothing
-    ''' if none comes.
+    ''' The text of the message box that comes up, answered by its button of that result (OK
+    ''' unless told), once the handler that showed it has returned; Nothing if none comes.
     ''' </summary>
-    Public Async Function Message() As Task(Of String)
+    Public Async Function Message(Optional ByVal answer As DialogResult = DialogResult.OK) As Task(Of String)
         Dim found As Form = Nothing
         Await Until(Function()
                         found = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
@@ -68,9 +78,59 @@ Module Harness
                     End Function)
         If found Is Nothing Then Return Nothing
         Dim text As String = CStr(found.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(found))
-        found.Close()
-        Await Until(Function() Not Application.OpenForms.Cast(Of Form).Contains(found))
+        Dim button As Button = found.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = answer.ToString())
+        If button IsNot Nothing Then button.PerformClick() Else found.Close()
+        Await Until(Function() Not Application.OpenForms.Cast(Of Form).Contains(found) AndAlso (Pending Is Nothing OrElse Pending.IsCompleted))
         Return text
+    End Function
+
+    ''' <summary>
+    ''' Presses a shortcut key on the screen, as its message loop hands a key down on; done once
+    ''' what the key opened has closed again.
+    ''' </summary>
+    Public Function PressKey(ByVal f As Form, ByVal key As Keys) As IAsyncResult
+        Return f.BeginInvoke(New MethodInvoker(Sub()
+                                                   Dim down As Message = Windows.Forms.Message.Create(f.Handle, &H100, New IntPtr(key And Keys.KeyCode), IntPtr.Zero)
+                                                   GetType(Control).GetMethod("ProcessCmdKey", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {down, key})
+                                               End Sub))
+    End Function
+
+    ''' <summary>The row of the grid whose first cell holds the code.</summary>
+    Public Function Row(ByVal f As Form, ByVal gridName As String, ByVal code As String) As DataGridViewRow
+        Return CType(Box(f, gridName), DataGridView).Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value).Trim() = code)
+    End Function
+
+    Public Function Cell(ByVal f As Form, ByVal gridName As String, ByVal code As String, ByVal column As String) As DataGridViewCell
+        Return Row(f, gridName, code).Cells(column)
+    End Function
+
+    ''' <summary>The codes in the first column of the grid, row by row.</summary>
+    Public Function Codes(ByVal f As Form, ByVal gridName As String) As String()
+        Return CType(Box(f, gridName), DataGridView).Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value).Trim()).ToArray()
+    End Function
+
+    Public Sub DoubleClickRow(ByVal f As Form, ByVal gridName As String, ByVal code As String)
+        Dim grid As DataGridView = CType(Box(f, gridName), DataGridView)
+        grid.CurrentCell = Row(f, gridName, code).Cells(0)
+        Pending = f.BeginInvoke(New MethodInvoker(Sub() GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, New Object() {EventArgs.Empty})))
+    End Sub
+
+    Private LastOpened As IAsyncResult
+
+    ''' <summary>
+    ''' Opens a screen from the main window by its shortcut key, once the screen opened before has
+    ''' given the main window back; Nothing if it does not come up.
+    ''' </summary>
+    Public Async Function Open(ByVal key As Keys, ByVal name As String) As Task(Of Form)
+        Await Until(Function() LastOpened Is Nothing OrElse LastOpened.IsCompleted)
+        LastOpened = PressKey(Shown("Form1"), key)
+        Return Await WaitForm(name)
+    End Function
+
+    ''' <summary>Closes the screen by its exit button and waits until it is gone.</summary>
+    Public Async Function CloseScreen(ByVal f As Form, Optional ByVal exitButton As String = "BtnExit") As Task
+        Press(f, exitButton)
+        Await Until(Function() Not f.Visible)
     End Function
 
 End Module
