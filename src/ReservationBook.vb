@@ -307,10 +307,11 @@ Public Class ReservationBook
     End Sub
 
     ''' <summary>
-    ''' Clears the student tab's boxes whether or not the delete succeeded.
+    ''' Cancels the reservation of the book whose code is on the student tab, then clears the
+    ''' student tab's boxes whether or not the delete succeeded.
     ''' </summary>
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
-        If DeleteReservation(Pid) Then
+        If DeleteReservation(TxtBookID.Text) Then
             GridBind()
         End If
         TxtBookID.Text = ""

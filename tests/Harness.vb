@@ -84,6 +84,14 @@ Module Harness
         Return text
     End Function
 
+    ''' <summary>True once the last press has returned without a message box; one that comes is closed.</summary>
+    Public Async Function Quiet() As Task(Of Boolean)
+        Await Until(Function() Pending.IsCompleted OrElse Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm"))
+        If Pending.IsCompleted Then Return True
+        Console.WriteLine("  message: " & Await Message())
+        Return False
+    End Function
+
     ''' <summary>
     ''' Presses a shortcut key on the screen, as its message loop hands a key down on; done once
     ''' what the key opened has closed again.

@@ -34,6 +34,7 @@ Module Program
             Await LoginTests.Run()
             Await MainWindowTests.Run()
             Await RegisterTests.Run()
+            Await DeskTests.Run()
         Catch ex As Exception
             Check("the tests ran to their end", False, ex.ToString())
         End Try

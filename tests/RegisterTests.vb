@@ -3,15 +3,15 @@ Imports System.Drawing
 ''' <summary>
 ''' Jobs 3 to 6: the registers of students, professors, book groups and books, each opened from
 ''' the main window. Each leaves its first row stored for the desk and the lists: student and
-''' professor 1, group G1 and book B1.
+''' professor 1 (named علی and مریم), group G1 and book B1.
 ''' </summary>
 Module RegisterTests
 
     Private ReadOnly Photo As New Bitmap(8, 8)
 
     Public Async Function Run() As Task
-        Await People(Keys.F1, "RegisterStudent", "StudentName")
-        Await People(Keys.F2, "RegisterProfessor", "ProfessorName")
+        Await People(Keys.F1, "RegisterStudent", "StudentName", "علی")
+        Await People(Keys.F2, "RegisterProfessor", "ProfessorName", "مریم")
         Await Groups()
         Await Books()
     End Function
@@ -39,9 +39,9 @@ Module RegisterTests
         CType(Box(f, "pictureBox1"), PictureBox).Image = Photo
     End Sub
 
-    Private Async Function People(ByVal key As Keys, ByVal screenName As String, ByVal nameColumn As String) As Task
+    Private Async Function People(ByVal key As Keys, ByVal screenName As String, ByVal nameColumn As String, ByVal firstName As String) As Task
         Dim f As Form = Await Open(key, screenName)
-        FillPerson(f, "1", "علی")
+        FillPerson(f, "1", firstName)
         Press(f, "BtnSave")
         Check(screenName & " saves a person with a photo and lists it", Await Until(Function() Codes(f, "dataGridView1").Contains("1")) AndAlso TypeOf Cell(f, "dataGridView1", "1", "Column1").FormattedValue Is Image)
         FillPerson(f, "2", "رضا")
@@ -51,7 +51,7 @@ Module RegisterTests
         FillPerson(f, "1", "حسن")
         Press(f, "BtnSave")
         Dim warning As String = Await Message()
-        Check(screenName & " warns of a repeated code and stores nothing", warning = "این کد تکراری است." AndAlso Codes(f, "dataGridView1").Length = 2 AndAlso CStr(Cell(f, "dataGridView1", "1", nameColumn).Value) = "علی", warning)
+        Check(screenName & " warns of a repeated code and stores nothing", warning = "این کد تکراری است." AndAlso Codes(f, "dataGridView1").Length = 2 AndAlso CStr(Cell(f, "dataGridView1", "1", nameColumn).Value) = firstName, warning)
 
         DoubleClickRow(f, "dataGridView1", "2")
         Check(screenName & " shows a double-clicked person", Await Until(Function() Box(f, "TxtPersonsName").Text = "رضا" AndAlso Box(f, "TxtPersonsAddress").Text = "تهران"))
