@@ -33,8 +33,10 @@ Module Program
             Await StartupTests.Run()
             Await LoginTests.Run()
             Await MainWindowTests.Run()
+            Await ListTests.Empty()
             Await RegisterTests.Run()
             Await DeskTests.Run()
+            Await ListTests.Run()
         Catch ex As Exception
             Check("the tests ran to their end", False, ex.ToString())
         End Try
