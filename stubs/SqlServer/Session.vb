@@ -36,7 +36,7 @@ Class Session
                     Case &H10 : Send(LoginAnswer())
                     Case &H1 : Send(BatchAnswer(message))
                     Case &H3 : Send(RpcAnswer(message))
-                    Case &H6 : Send(Done(&HFD, DoneAttention, 0))
+                    Case &H6 : Send(Done(New MemoryStream, &HFD, DoneAttention, 0))
                 End Select
                 message = ReadMessage(type)
             End While
@@ -119,8 +119,7 @@ Class Session
         w.Write({CByte(&H74), CByte(0), CByte(0), CByte(4)})
         WriteBVarChar(w, name)
         w.Write({CByte(11), CByte(0), CByte(0), CByte(0)})
-        w.Write(Done(&HFD, 0, 0).ToArray())
-        Return answer
+        Return Done(answer, &HFD, 0, 0)
     End Function
 
     Private Function BatchAnswer(ByVal message As Byte()) As MemoryStream
@@ -130,10 +129,10 @@ Class Session
         Try
             Dim result As Database.Result = Data.Execute(sql, New Dictionary(Of String, Object))
             WriteResult(answer, result)
-            answer.Write(Done(&HFD, DoneCount, result.Affected).ToArray(), 0, 13)
+            Done(answer, &HFD, DoneCount, result.Affected)
         Catch ex As Exception
             WriteError(answer, ex.Message, "")
-            answer.Write(Done(&HFD, DoneError, 0).ToArray(), 0, 13)
+            Done(answer, &HFD, DoneError, 0)
         End Try
         Return answer
     End Function
@@ -153,12 +152,12 @@ Class Session
             End While
             Dim result As Database.Result = Data.RunProcedure(name, parameters)
             WriteResult(answer, result)
-            answer.Write(Done(&HFF, DoneCount Or DoneMore, result.Affected).ToArray(), 0, 13)
+            Done(answer, &HFF, DoneCount Or DoneMore, result.Affected)
             answer.Write({&H79, 0, 0, 0, 0}, 0, 5)
-            answer.Write(Done(&HFE, 0, 0).ToArray(), 0, 13)
+            Done(answer, &HFE, 0, 0)
         Catch ex As Exception
             WriteError(answer, ex.Message, name)
-            answer.Write(Done(&HFE, DoneError, 0).ToArray(), 0, 13)
+            Done(answer, &HFE, DoneError, 0)
         End Try
         Return answer
     End Function
@@ -237,9 +236,8 @@ Class Session
         w.Write(1)
     End Sub
 
-    ' DONE (0xFD), DONEPROC (0xFE) or DONEINPROC (0xFF): status, current command, row count.
-    Private Shared Function Done(ByVal token As Byte, ByVal status As UShort, ByVal count As Long) As MemoryStream
-        Dim answer As New MemoryStream
+    ' Adds DONE (0xFD), DONEPROC (0xFE) or DONEINPROC (0xFF): status, current command, row count.
+    Private Shared Function Done(ByVal answer As MemoryStream, ByVal token As Byte, ByVal status As UShort, ByVal count As Long) As MemoryStream
         Dim w As New BinaryWriter(answer)
         w.Write(token)
         w.Write(status)
