@@ -36,15 +36,8 @@ Module Harness
     ''' <summary>The shown screen of that name, once it is up; Nothing if it does not come.</summary>
     Public Async Function WaitForm(ByVal name As String) As Task(Of Form)
         Await Until(Function() Shown(name) IsNot Nothing)
-        If Shown(name) IsNot Nothing Then Screens.Add(Shown(name))
         Return Shown(name)
     End Function
-
-    ''' <summary>
-    ''' Every screen the tests saw, disposed at the end: Mono's finalizer of a screen left to it
-    ''' at exit fails once the drawing library has shut down.
-    ''' </summary>
-    Public ReadOnly Screens As New HashSet(Of Form)
 
     Public Function Box(ByVal f As Form, ByVal name As String) As Control
         Return f.Controls.Find(name, True)(0)

@@ -43,7 +43,11 @@ Module ListTests
         Check("ListExitBook lists the book on loan and its borrower", row IsNot Nothing AndAlso row.Contains("B1") AndAlso row.Contains("علی"))
 
         ' Nothing in the main window opens the report screen: it is opened here as the lists are.
-        Dim opened As IAsyncResult = Shown("Form1").BeginInvoke(New MethodInvoker(Sub() Call New library_VB.report().ShowDialog()))
+        Dim opened As IAsyncResult = Shown("Form1").BeginInvoke(New MethodInvoker(Sub()
+                                                                                      Using screen As New library_VB.report()
+                                                                                          screen.ShowDialog()
+                                                                                      End Using
+                                                                                  End Sub))
         Dim report As Form = Await WaitForm("report")
         Check("the report screen lists the stored book", report IsNot Nothing AndAlso Rows(report).Length = 1 AndAlso Rows(report)(0).Contains("B1"))
         report.Close()

@@ -21,9 +21,6 @@ Module Program
         GetType(library_VB.login).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}})
         Check("Exit closes the main window and ends the program", ExitChosen)
         Console.WriteLine(Passed & " passed, " & Failed & " failed")
-        For Each screen As Form In Screens
-            screen.Dispose()
-        Next
         Return If(Failed = 0, 0, 1)
     End Function
 
