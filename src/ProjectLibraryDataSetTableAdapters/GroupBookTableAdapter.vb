@@ -9,16 +9,7 @@ Namespace ProjectLibraryDataSetTableAdapters
     Public Class GroupBookTableAdapter
         Inherits Global.System.ComponentModel.Component
 
-        Private _clearBeforeFill As Boolean = True
-
-        Public Property ClearBeforeFill() As Boolean
-            Get
-                Return Me._clearBeforeFill
-            End Get
-            Set(ByVal value As Boolean)
-                Me._clearBeforeFill = value
-            End Set
-        End Property
+        Public Property ClearBeforeFill As Boolean = True
 
         Public Overloads Overridable Function Fill(ByVal dataTable As ProjectLibraryDataSet.GroupBookDataTable) As Integer
             Dim connection As New Global.System.Data.SqlClient.SqlConnection(My.MySettings.Default.ProjectLibraryConnectionString)
