@@ -44,8 +44,11 @@ Public Class FormReciveBookProfessor
             objAdapter.SelectCommand = ObjCommand
 
             ObjConnection.Open()
-            ObjCommand.ExecuteNonQuery()
-            ObjConnection.Close()
+            Try
+                ObjCommand.ExecuteNonQuery()
+            Finally
+                ObjConnection.Close()
+            End Try
             ' A new table is created on each lookup, so rows from an earlier search are not mixed
             ' in.
             ObjTable = New DataTable
@@ -88,8 +91,11 @@ Public Class FormReciveBookProfessor
             Cmd.Parameters.AddWithValue("@BookID", TxtBookID.Text)
             Cmd.Connection = ObjConnection
             ObjConnection.Open()
-            Cmd.ExecuteNonQuery()
-            ObjConnection.Close()
+            Try
+                Cmd.ExecuteNonQuery()
+            Finally
+                ObjConnection.Close()
+            End Try
             Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -107,12 +113,16 @@ Public Class FormReciveBookProfessor
             ObjAdapter.SelectCommand = ObjCommand
 
             ObjConnection.Open()
-            ObjCommand.ExecuteNonQuery()
-            ObjConnection.Close()
+            Try
+                ObjCommand.ExecuteNonQuery()
+            Finally
+                ObjConnection.Close()
+            End Try
             Dim ObjTable As New DataTable
             ObjAdapter.Fill(ObjTable)
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
         End Try
     End Function
