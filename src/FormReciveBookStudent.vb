@@ -61,6 +61,7 @@ Public Class FormReciveBookStudent
             End If
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -81,12 +82,13 @@ Public Class FormReciveBookStudent
             ObjConnection.Close()
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
     End Function
     ''' <summary>
-    ''' Swallows any exception and returns False without a message.
+    ''' Shows any exception's message and returns False.
     ''' </summary>
     Private Function GridBind() As Boolean
         Try
@@ -102,7 +104,9 @@ Public Class FormReciveBookStudent
             Dim objtable As New DataTable
             ObjAdapter.Fill(objtable)
             Return True
-        Catch
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
             Return False
         End Try
     End Function
