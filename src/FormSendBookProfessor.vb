@@ -59,6 +59,7 @@ Public Class FormSendBookProfessor
             End If
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -89,11 +90,13 @@ Public Class FormSendBookProfessor
             ObjConnection.Close()
             Return True
         Catch ex As SqlException
-            ' Every SqlException carries this HRESULT, so any server error from the insert shows
-            ' the unavailable-book warning. The procedure's own error for an unavailable book is
-            ' one such case. Exceptions of other types are not caught here.
-            If ex.ErrorCode.ToString = "-2146232060" Then
+            ' A repeated key means the book is already out, and shows the unavailable-book warning;
+            ' any other server error shows its own message. Exceptions of other types are not
+            ' caught here.
+            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                 MessageBox.Show("این کتاب در حال حاضر در کتابخانه موجود نمی باشد", "هشدار")
+            Else
+                MessageBox.Show(ex.Message)
             End If
             Return False
         Finally
@@ -121,6 +124,7 @@ Public Class FormSendBookProfessor
             ObjAdapter.Fill(resultTable)
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             Return False
         End Try
     End Function
@@ -132,7 +136,7 @@ Public Class FormSendBookProfessor
     End Sub
 
     ''' <summary>
-    ''' There is no Try block here, so a database error leaves this handler as an exception.
+    ''' A database error is shown and the handler returns with the shared connection closed.
     ''' </summary>
     Private Sub BtnShowBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnShowBook.Click
         Dim ObjAdapter As SqlDataAdapter
@@ -149,11 +153,17 @@ Public Class FormSendBookProfessor
         ObjCommand.Parameters.AddWithValue("@BookISBN", Me.TxtISBN.Text)
         ObjAdapter = New SqlDataAdapter
         ObjAdapter.SelectCommand = ObjCommand
-        ObjConnection.Open()
-        ObjCommand.ExecuteNonQuery()
-        ObjConnection.Close()
-        ObjTable = New DataTable
-        ObjAdapter.Fill(ObjTable)
+        Try
+            ObjConnection.Open()
+            ObjCommand.ExecuteNonQuery()
+            ObjConnection.Close()
+            ObjTable = New DataTable
+            ObjAdapter.Fill(ObjTable)
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         If ObjTable.Rows.Count <> 0 Then
             Me.TxtBookName.Text = ObjTable.Rows(0).Item("BookName").ToString
             Me.TxtBookWriteBy.Text = ObjTable.Rows(0).Item("BookWritenBy").ToString
@@ -163,10 +173,9 @@ Public Class FormSendBookProfessor
             Me.BtnSave.Focus()
         Else
             MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
+            ' Without a match, focus returns to the book code box.
+            Me.TxtBookID.Focus()
         End If
-        ' This runs after both branches, so focus always ends on the book code box, even after a
-        ' match.
-        Me.TxtBookID.Focus()
 
     End Sub
 
@@ -175,9 +184,10 @@ Public Class FormSendBookProfessor
         ' The values saved are whatever the boxes hold. Nothing checks that either lookup matched.
         If (Me.InsertSendBookStudent(Me.TxtPersonsID.Text, Me.TxtPersonsName.Text, Me.TxtPersonsFamily.Text, Me.TxtPersonsBerth.Text, Me.TxtPersonsSex.Text, Me.TxtPersonsnalityID.Text, Me.TxtPersonsPhone.Text, Me.TxtPersonsAddress.Text, Me.TxtBookID.Text, Me.TxtBookName.Text, Me.TxtBookWriteBy.Text, Me.TxtBookDate.Text, Me.TxtBookDescription.Text, Me.TxtISBN.Text)) Then
             Me.GridBind()
+        Else
+            Return
         End If
-        ' All boxes are cleared whether or not the insert succeeded. After a refusal, both codes
-        ' must be entered and looked up again.
+        ' All boxes are cleared only after the insert succeeded.
         Me.TxtBookID.Text = ""
         Me.TxtBookName.Text = ""
         Me.TxtBookWriteBy.Text = ""
