@@ -57,6 +57,7 @@ Public Class FormSendBookStudent
             End If
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -97,10 +98,12 @@ Public Class FormSendBookStudent
             ObjConnection.Close()
             Return True
         Catch ex As SqlException
-            ' Only this error code shows the not-available warning. Any other SqlException returns
-            ' False with no message.
-            If ex.ErrorCode.ToString = "-2146232060" Then
+            ' A repeated key means the book is already out, and shows the not-available warning.
+            ' Any other SqlException shows its own message.
+            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                 MessageBox.Show("این کتاب در حال حاضر در کتابخانه موجود نمی باشد", "هشدار")
+            Else
+                MessageBox.Show(ex.Message)
 
             End If
             Return False
@@ -133,6 +136,7 @@ Public Class FormSendBookStudent
             ObjAdapter.Fill(ObjTable)
             Return True
         Catch
+            ObjConnection.Close()
             Return False
         End Try
     End Function
@@ -146,7 +150,7 @@ Public Class FormSendBookStudent
         TxtBookID.Focus()
     End Sub
     ''' <summary>
-    ''' There is no Try here, so a database error is not caught in this handler.
+    ''' A database error is shown and the handler returns with the shared connection closed.
     ''' </summary>
     Private Sub BtnShowBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnShowBook.Click
         Dim cmd As New SqlCommand
@@ -161,11 +165,17 @@ Public Class FormSendBookStudent
         cmd.Parameters.AddWithValue("@BookISBN", TxtISBN.Text)
         Dim adapter As New SqlDataAdapter
         adapter.SelectCommand = cmd
-        ObjConnection.Open()
-        cmd.ExecuteNonQuery()
-        ObjConnection.Close()
-        ObjTable = New DataTable
-        adapter.Fill(ObjTable)
+        Try
+            ObjConnection.Open()
+            cmd.ExecuteNonQuery()
+            ObjConnection.Close()
+            ObjTable = New DataTable
+            adapter.Fill(ObjTable)
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         If ObjTable.Rows.Count <> 0 Then
             TxtBookName.Text = ObjTable.Rows(0).Item("BookName").ToString
             TxtBookWriteBy.Text = ObjTable.Rows(0).Item("BookWritenBy").ToString
@@ -176,10 +186,9 @@ Public Class FormSendBookStudent
 
         Else
             MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
+            ' Without a match, focus returns to the book code box.
+            TxtBookID.Focus()
         End If
-        ' Runs in both branches, so focus ends on the book code box even after BtnSave.Focus
-        ' above.
-        TxtBookID.Focus()
     End Sub
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         ' The arguments must stay in the same order as the parameters of InsertSendBookStudent,
@@ -199,8 +208,10 @@ Public Class FormSendBookStudent
                                  TxtBookDescription.Text, _
                                  TxtISBN.Text) Then
             GridBind()
+        Else
+            Return
         End If
-        ' Both groups are cleared whether or not the insert succeeded.
+        ' Both groups are cleared only after the insert succeeded.
         TxtBookID.Text = ""
         TxtBookName.Text = ""
         TxtBookWriteBy.Text = ""
