@@ -31,6 +31,8 @@ Namespace Full_Library_
                 ErrorMessage = ex.Message
                 ErrorCode = ex.ErrorCode.ToString
                 Return False
+            Finally
+                Cn.Close()
             End Try
 
         End Function
