@@ -33,10 +33,12 @@ Public Class GroupBook
             ObjConnection.Close()
             Return True
         Catch ex As SqlException
-            ' Only this error code gets the duplicate-code message; any other SQL error returns
-            ' False with no message.
-            If ex.ErrorCode.ToString = "-2146232060" Then
+            ' Only a repeated key gets the duplicate-code message; any other SQL error shows its own
+            ' message.
+            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                 MessageBox.Show("این کد تکراری است.")
+            Else
+                MessageBox.Show(ex.Message)
             End If
             Return False
         Finally
@@ -56,7 +58,8 @@ Public Class GroupBook
             cmd.ExecuteNonQuery()
             ObjConnection.Close()
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
         Finally
             ObjConnection.Close()
@@ -100,6 +103,8 @@ Public Class GroupBook
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
     Private Function GridBind() As Boolean
@@ -121,8 +126,11 @@ Public Class GroupBook
             dataGridView1.DataSource = dt
             dataGridView1.AutoGenerateColumns = False
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 #End Region
@@ -135,10 +143,10 @@ Public Class GroupBook
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If InsertGroupBook(TxtIDGroupBook.Text, TxtGroupBookName.Text) Then
             GridBind()
+            ' The boxes are cleared only when the insert succeeded.
+            TxtIDGroupBook.Text = ""
+            TxtGroupBookName.Text = ""
         End If
-        ' The boxes are cleared whether or not the insert succeeded.
-        TxtIDGroupBook.Text = ""
-        TxtGroupBookName.Text = ""
     End Sub
     Private Sub BtnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelete.Click
         If DeleteGroupBook(Pid) Then
@@ -155,9 +163,9 @@ Public Class GroupBook
         ' change its code.
         If UpdateGroupBook(Pid, TxtGroupBookName.Text) Then
             GridBind()
+            TxtIDGroupBook.Text = ""
+            TxtGroupBookName.Text = ""
         End If
-        TxtIDGroupBook.Text = ""
-        TxtGroupBookName.Text = ""
     End Sub
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
         Me.Close()
