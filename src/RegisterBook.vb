@@ -19,7 +19,7 @@ Public Partial Class RegisterBook
 
 #Region "متغیر"
     ''' <summary>
-    ''' Holds the id from the row last double-clicked in either grid. BtnDelete passes it to
+    ''' Holds the id from the row last double-clicked in the book grid. BtnDelete passes it to
     ''' DeleteBook.
     ''' </summary>
     Dim Pid As String = ""
@@ -28,7 +28,7 @@ Public Partial Class RegisterBook
 #Region "توابع"
 
     ''' <summary>
-    ''' Returns False on any failure and shows no message. The caller then clears the fields anyway.
+    ''' Returns False on any failure after showing the error. The caller then leaves the fields as they are.
     ''' </summary>
     Private Function DeleteBook(ByVal BookID As String) As Boolean
         Try
@@ -37,14 +37,17 @@ Public Partial Class RegisterBook
             objCommand.CommandText = "DeleteBook"
             objCommand.Parameters.AddWithValue("@BookID", BookID)
             objCommand.Connection = ObjConnection
-            ' If ExecuteNonQuery throws, Close is skipped and the shared connection stays open for
+            ' If ExecuteNonQuery throws, the Finally block still closes the shared connection for
             ' the next call.
             ObjConnection.Open()
             objCommand.ExecuteNonQuery()
             ObjConnection.Close()
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -69,6 +72,8 @@ Public Partial Class RegisterBook
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -96,6 +101,8 @@ Public Partial Class RegisterBook
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
 
     End Function
@@ -121,8 +128,11 @@ Public Partial Class RegisterBook
             dataGridView1.DataSource = ObjTable
             dataGridView1.AutoGenerateColumns = False
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -150,6 +160,8 @@ Public Partial Class RegisterBook
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
 
     End Function
@@ -170,8 +182,11 @@ Public Partial Class RegisterBook
             dataGridView2.AutoGenerateColumns = False
             dataGridView2.DataSource = ObjTable
             Return True
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -201,16 +216,16 @@ Public Partial Class RegisterBook
         ' Pid is empty until a row is double-clicked. The button is also disabled until then.
         If DeleteBook(Pid) Then
             GridBind()
+            TxtBookID.Text = ""
+            TxtBookName.Text = ""
+            TxtWriteByBook.Text = ""
+            TxtBookDate.Text = ""
+            TxtBookDescription.Text = ""
+            title.Text = ""
+            TxtBookISBN.Text = ""
+            BtnDelete.Enabled = False
+            BtnUpdate.Enabled = False
         End If
-        TxtBookID.Text = ""
-        TxtBookName.Text = ""
-        TxtWriteByBook.Text = ""
-        TxtBookDate.Text = ""
-        TxtBookDescription.Text = ""
-        title.Text = ""
-        TxtBookISBN.Text = ""
-        BtnDelete.Enabled = False
-        BtnUpdate.Enabled = False
     End Sub
 
     Private Sub BtnUpdate_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnUpdate.Click
@@ -218,14 +233,14 @@ Public Partial Class RegisterBook
         If UpdateBook(TxtBookID.Text, TxtBookName.Text, TxtWriteByBook.Text, TxtBookDate.Text, TxtBookDescription.Text, title.Text, TxtBookISBN.Text) Then
             GridBind()
 
+            TxtBookID.Text = ""
+            TxtBookName.Text = ""
+            TxtWriteByBook.Text = ""
+            TxtBookDate.Text = ""
+            TxtBookDescription.Text = ""
+            title.Text = ""
+            TxtBookISBN.Text = ""
         End If
-        TxtBookID.Text = ""
-        TxtBookName.Text = ""
-        TxtWriteByBook.Text = ""
-        TxtBookDate.Text = ""
-        TxtBookDescription.Text = ""
-        title.Text = ""
-        TxtBookISBN.Text = ""
     End Sub
 
     Private Sub BtnExit_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnExit.Click
@@ -241,7 +256,9 @@ Public Partial Class RegisterBook
 
             If openfile.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 ' Image.FromFile keeps the file open until the image is disposed.
+                Dim oldImage As Image = pictureBox1.Image
                 pictureBox1.Image = Image.FromFile(openfile.FileName)
+                If oldImage IsNot Nothing Then oldImage.Dispose()
             End If
         Catch ex As SystemException
             MessageBox.Show(ex.Message)
@@ -287,7 +304,6 @@ Public Partial Class RegisterBook
 
 
         If dataGridView2.Rows.Count <> 0 Then
-            Pid = dataGridView2.CurrentRow.Cells(0).Value.ToString().Trim()
 
             If ShowDataGroupBook(dataGridView2.CurrentRow.Cells(0).Value.ToString().Trim()) Then
                 ' title gets the group name, not the group id. Save and Update store this text.
