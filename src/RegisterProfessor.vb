@@ -31,7 +31,7 @@ Public Partial Class RegisterProfessor
             ObjComm.Parameters.AddWithValue("@ProfessorAddress", ProfessorAddress)
             ObjComm.Parameters.AddWithValue("@ProfessorTimeOut", ProfessorTimeOut)
             ' A picture must be chosen first. With pictureBox1.Image empty the conversion throws,
-            ' and only SqlException is caught here.
+            ' and the error is shown and False is returned.
             ObjComm.Parameters.AddWithValue("@img", ConvertImageToByteArray(Professorimg, System.Drawing.Imaging.ImageFormat.Jpeg))
             ObjComm.Connection = ObjConnection
             ObjConnection.Open()
@@ -39,10 +39,15 @@ Public Partial Class RegisterProfessor
             ObjConnection.Close()
             Return True
         Catch ex As System.Data.SqlClient.SqlException
-            If ex.ErrorCode.ToString() = "-2146232060" Then
+            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                 MessageBox.Show("این کد تکراری است.")
+            Else
+                MessageBox.Show(ex.Message)
             End If
             ' False tells the caller to skip the grid refresh.
+            Return False
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
             Return False
         Finally
             ' Closing again on failure keeps the shared connection closed, so the next Open does
@@ -52,7 +57,7 @@ Public Partial Class RegisterProfessor
     End Function
 
     ''' <summary>
-    ''' Any failure returns False with no message, and the grid is then left as it was.
+    ''' Any failure shows its message and returns False, and the grid is then left as it was.
     ''' </summary>
     Private Function DeleteProfessor(ByVal IDProfessor As String) As Boolean
         Try
@@ -65,8 +70,11 @@ Public Partial Class RegisterProfessor
             ObjComm.ExecuteNonQuery()
             ObjConnection.Close()
             Return True
-        Catch
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -95,6 +103,8 @@ Public Partial Class RegisterProfessor
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -117,6 +127,8 @@ Public Partial Class RegisterProfessor
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -141,8 +153,11 @@ Public Partial Class RegisterProfessor
             dataGridView1.DataSource = ObjTable
             dataGridView1.AutoGenerateColumns = False
             Return True
-        Catch
+        Catch ex As System.Exception
+            MessageBox.Show(ex.Message)
             Return False
+        Finally
+            ObjConnection.Close()
         End Try
     End Function
 
@@ -169,18 +184,18 @@ Public Partial Class RegisterProfessor
         If (InsertProfessor(TxtPersonsID.Text, TxtPersonsName.Text, TxtPersonsFamily.Text, TxtPersonsBerth.Text, TxtPersonsGender.Text, TxtPersonsnalityID.Text _
          , TxtPersonsPhone.Text, TxtPersonsAddress.Text, DateRegister.Text, pictureBox1.Image)) Then
             GridBind()
-        End If
 
-        ' The fields are cleared whether or not the insert succeeded. The picture and the date are
-        ' kept.
-        TxtPersonsID.Text = ""
-        TxtPersonsName.Text = ""
-        TxtPersonsFamily.Text = ""
-        TxtPersonsnalityID.Text = ""
-        TxtPersonsGender.Text = ""
-        TxtPersonsBerth.Text = ""
-        TxtPersonsPhone.Text = ""
-        TxtPersonsAddress.Text = ""
+            ' The fields are cleared only when the insert succeeded. The picture and the date are
+            ' kept.
+            TxtPersonsID.Text = ""
+            TxtPersonsName.Text = ""
+            TxtPersonsFamily.Text = ""
+            TxtPersonsnalityID.Text = ""
+            TxtPersonsGender.Text = ""
+            TxtPersonsBerth.Text = ""
+            TxtPersonsPhone.Text = ""
+            TxtPersonsAddress.Text = ""
+        End If
     End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDelete.Click
@@ -211,15 +226,15 @@ Public Partial Class RegisterProfessor
         If (UpdateProfessor(Pid, TxtPersonsName.Text, TxtPersonsFamily.Text, TxtPersonsBerth.Text, TxtPersonsGender.Text, TxtPersonsnalityID.Text _
          , TxtPersonsPhone.Text, TxtPersonsAddress.Text, DateRegister.Text)) Then
             GridBind()
+            TxtPersonsID.Text = ""
+            TxtPersonsName.Text = ""
+            TxtPersonsFamily.Text = ""
+            TxtPersonsnalityID.Text = ""
+            TxtPersonsGender.Text = ""
+            TxtPersonsBerth.Text = ""
+            TxtPersonsPhone.Text = ""
+            TxtPersonsAddress.Text = ""
         End If
-        TxtPersonsID.Text = ""
-        TxtPersonsName.Text = ""
-        TxtPersonsFamily.Text = ""
-        TxtPersonsnalityID.Text = ""
-        TxtPersonsGender.Text = ""
-        TxtPersonsBerth.Text = ""
-        TxtPersonsPhone.Text = ""
-        TxtPersonsAddress.Text = ""
     End Sub
 
     Private Sub BtnExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnExit.Click
@@ -261,7 +276,11 @@ Public Partial Class RegisterProfessor
             ftd.Title = "انتخاب تصوير"
             If (ftd.ShowDialog() = DialogResult.OK) Then
                 ' Image.FromFile keeps the file locked until the image is disposed.
+                Dim oldImage As Image = pictureBox1.Image
                 pictureBox1.Image = Image.FromFile(ftd.FileName)
+                If oldImage IsNot Nothing Then
+                    oldImage.Dispose()
+                End If
             End If
         Catch ex As SystemException
             ' Image.FromFile throws OutOfMemoryException for a file that is not a valid image.
