@@ -58,16 +58,21 @@ Public Class RegisterStudent
       Return (True)
 
     Catch Exp As SqlException
-      ' The message appears only when ErrorCode equals this value. Any other SqlException returns
-      ' False with no message.
-      If Exp.ErrorCode.ToString = "-2146232060" Then
+      ' The duplicate-code message appears only for a key violation. Any other SqlException shows
+      ' its own message.
+      If Exp.Number = 2627 OrElse Exp.Number = 2601 Then
         MessageBox.Show("این کد تکراری است.")
+      Else
+        MessageBox.Show(Exp.Message)
       End If
+      Return (False)
+    Catch ex As Exception
+      MessageBox.Show(ex.Message)
       Return (False)
     Finally
       ' Runs on both success and failure, so the shared connection is closed before the next Open.
-      ' Only SqlException is caught. Other exceptions, such as one from converting a Nothing
-      ' image, still reach the caller after this runs.
+      ' Other exceptions, such as one from converting a Nothing image, show their message and
+      ' return False.
       ObjConnection.Close()
     End Try
 
@@ -87,8 +92,11 @@ Public Class RegisterStudent
       Command.ExecuteNonQuery()
       ObjConnection.Close()
       Return (True)
-    Catch
+    Catch ex As Exception
+      MessageBox.Show(ex.Message)
       Return (False)
+    Finally
+      ObjConnection.Close()
     End Try
   End Function
   Private Function UpdateStudent(ByVal IDStudent As String, ByVal StudentName As String, ByVal StudentFamily As String, ByVal StudentDataBirth As String, ByVal StudentGender As String, ByVal StudentIDCard As String, ByVal StudentPhone As String, ByVal StudentAddress As String, ByVal StudentTimeOut As String) As Boolean
@@ -117,6 +125,8 @@ Public Class RegisterStudent
     Catch ex As Exception
       MessageBox.Show(ex.Message)
       Return (False)
+    Finally
+      ObjConnection.Close()
     End Try
   End Function
   Private Function ShowDataStudent(ByVal IDStudent As String) As Boolean
@@ -144,6 +154,8 @@ Public Class RegisterStudent
       MessageBox.Show(ex.Message)
       Return (False)
 
+    Finally
+      ObjConnection.Close()
     End Try
   End Function
 
@@ -169,8 +181,11 @@ Public Class RegisterStudent
       dataGridView1.AutoGenerateColumns = False
       Return (True)
 
-    Catch
+    Catch ex As Exception
+      MessageBox.Show(ex.Message)
       Return (False)
+    Finally
+      ObjConnection.Close()
     End Try
   End Function
 
@@ -181,16 +196,16 @@ Public Class RegisterStudent
     ' passed as a string.
     If (InsertStudent(TxtPersonsID.Text, TxtPersonsName.Text, TxtPersonsFamily.Text, TxtPersonsBerth.Text, TxtPersonsGender.Text, TxtPersonsnalityID.Text, TxtPersonsPhone.Text, TxtPersonsAddress.Text, DateRegister.Text, pictureBox1.Image) = True) Then
       GridBind()
+      ' The fields are cleared only when the insert succeeded. The photo and date are kept.
+      TxtPersonsID.Text = ""
+      TxtPersonsName.Text = ""
+      TxtPersonsFamily.Text = ""
+      TxtPersonsnalityID.Text = ""
+      TxtPersonsGender.Text = ""
+      TxtPersonsBerth.Text = ""
+      TxtPersonsPhone.Text = ""
+      TxtPersonsAddress.Text = ""
     End If
-    ' The fields are cleared whether or not the insert succeeded. The photo and date are kept.
-    TxtPersonsID.Text = ""
-    TxtPersonsName.Text = ""
-    TxtPersonsFamily.Text = ""
-    TxtPersonsnalityID.Text = ""
-    TxtPersonsGender.Text = ""
-    TxtPersonsBerth.Text = ""
-    TxtPersonsPhone.Text = ""
-    TxtPersonsAddress.Text = ""
   End Sub
 
 
@@ -221,16 +236,16 @@ Public Class RegisterStudent
     ' not the order of the controls on screen.
     If (UpdateStudent(Pid, TxtPersonsName.Text, TxtPersonsFamily.Text, TxtPersonsBerth.Text, TxtPersonsGender.Text, TxtPersonsnalityID.Text, TxtPersonsPhone.Text, TxtPersonsAddress.Text, DateRegister.Text) = True) Then
       GridBind()
-    End If
 
-    TxtPersonsID.Text = ""
-    TxtPersonsName.Text = ""
-    TxtPersonsFamily.Text = ""
-    TxtPersonsnalityID.Text = ""
-    TxtPersonsGender.Text = ""
-    TxtPersonsBerth.Text = ""
-    TxtPersonsPhone.Text = ""
-    TxtPersonsAddress.Text = ""
+      TxtPersonsID.Text = ""
+      TxtPersonsName.Text = ""
+      TxtPersonsFamily.Text = ""
+      TxtPersonsnalityID.Text = ""
+      TxtPersonsGender.Text = ""
+      TxtPersonsBerth.Text = ""
+      TxtPersonsPhone.Text = ""
+      TxtPersonsAddress.Text = ""
+    End If
   End Sub
 
 
@@ -272,7 +287,9 @@ Public Class RegisterStudent
 
       If ofd.ShowDialog = DialogResult.OK Then
         ' Image.FromFile keeps the file locked while the image is in use.
+        Dim oldImage As Image = pictureBox1.Image
         pictureBox1.Image = Image.FromFile(ofd.FileName)
+        If oldImage IsNot Nothing Then oldImage.Dispose()
       End If
     Catch exc As SystemException
       MessageBox.Show(exc.Message)
