@@ -49,6 +49,7 @@ Public Class ReservationBook
             Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            ObjConnection.Close()
             Return False
         End Try
     End Function
@@ -84,6 +85,7 @@ Public Class ReservationBook
             Return True
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            ObjConnection.Close()
             Return False
         End Try
     End Function
@@ -111,7 +113,7 @@ Public Class ReservationBook
             ObjConnection.Close()
             ObjTable = New DataTable
             objDA.Fill(ObjTable)
-            If ObjTable.Rows.Count = 0 Then
+            If ObjTable.Rows.Count <> 0 Then
                 TxtBookName.Text = ObjTable.Rows.Item(0).Item("BookName").ToString
                 TxtBookWriteBy.Text = ObjTable.Rows.Item(0).Item("BookWritenBy").ToString
                 TxtBookDate.Text = ObjTable.Rows.Item(0).Item("BookData").ToString
@@ -149,10 +151,10 @@ Public Class ReservationBook
             ObjConnection.Close()
             ObjTable = New DataTable
             objDA.Fill(ObjTable)
-            If ObjTable.Rows.Count = 0 Then
-                TxtBookName.Text = ObjTable.Rows.Item(0).Item("BookName").ToString
-                TxtBookWriteBy.Text = ObjTable.Rows.Item(0).Item("BookWritenBy").ToString
-                TxtBookDate.Text = ObjTable.Rows.Item(0).Item("BookData").ToString
+            If ObjTable.Rows.Count <> 0 Then
+                TxtBookNameP.Text = ObjTable.Rows.Item(0).Item("BookName").ToString
+                TxtBookWriteByP.Text = ObjTable.Rows.Item(0).Item("BookWritenBy").ToString
+                TxtBookDateP.Text = ObjTable.Rows.Item(0).Item("BookData").ToString
             Else
                 MessageBox.Show("این کتاب قبلا رزرو شده است", "هشدار")
             End If
@@ -167,10 +169,11 @@ Public Class ReservationBook
     End Sub
 
     ''' <summary>
-    ''' Nothing here catches exceptions, so a database error leaves this handler with the connection
-    ''' in whatever state it reached.
+    ''' A database error is shown as a message and the shared connection is closed before the
+    ''' handler returns.
     ''' </summary>
     Private Sub button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button5.Click
+        Try
         Dim ObjCommand As New SqlClient.SqlCommand
         ObjCommand.CommandType = CommandType.StoredProcedure
         ObjCommand.CommandText = "SearchBookReservation"
@@ -194,6 +197,10 @@ Public Class ReservationBook
         Else
             MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
         End If
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
     ''' <summary>
     ''' Unlike the lookups, this function uses its arguments, so callers must pass the text before
@@ -227,9 +234,12 @@ Public Class ReservationBook
             ObjConnection.Close()
             Return True
         Catch ex As SqlClient.SqlException
-            ' Only this error code shows a message. Any other SQL error returns False silently.
-            If ex.ErrorCode.ToString = "-2146232060" Then
+            ' A repeated key means the book is already reserved. Any other SQL error shows its own
+            ' message.
+            If ex.Number = 2627 OrElse ex.Number = 2601 Then
                 MessageBox.Show("این کتاب قبلا رزرو شده است", "هشدار")
+            Else
+                MessageBox.Show(ex.Message)
             End If
             Return False
         Finally
@@ -256,12 +266,12 @@ Public Class ReservationBook
             objDA.Fill(objdt)
             Return True
         Catch
+            ObjConnection.Close()
             Return False
         End Try
     End Function
     ''' <summary>
-    ''' Any failure returns False with no message, so callers cannot tell why a delete did not
-    ''' happen.
+    ''' Any failure shows its message and returns False.
     ''' </summary>
     Private Function DeleteReservation(ByVal BookID As String) As Boolean
         Try
@@ -274,27 +284,29 @@ Public Class ReservationBook
             ObjCommand.ExecuteNonQuery()
             ObjConnection.Close()
             Return True
-        Catch
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
             Return False
         End Try
     End Function
     Private Pid As String = ""
     ''' <summary>
     ''' The boxes are read by InsertReservation before they are cleared below. They are cleared
-    ''' whether the insert succeeded or not.
+    ''' only when the insert succeeded.
     ''' </summary>
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         If InsertReservation(TxtBookID.Text, TxtBookName.Text, _
                             TxtBookWriteBy.Text, TxtBookDate.Text, TxtID.Text, TxtName.Text, TxtFamily.Text) Then
             GridBind()
+            TxtBookID.Text = ""
+            TxtBookName.Text = ""
+            TxtBookWriteBy.Text = ""
+            TxtBookDate.Text = ""
+            TxtID.Text = ""
+            TxtName.Text = ""
+            TxtFamily.Text = ""
         End If
-        TxtBookID.Text = ""
-        TxtBookName.Text = ""
-        TxtBookWriteBy.Text = ""
-        TxtBookDate.Text = ""
-        TxtID.Text = ""
-        TxtName.Text = ""
-        TxtFamily.Text = ""
     End Sub
 
     Private Sub BtnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnExit.Click
@@ -324,6 +336,7 @@ Public Class ReservationBook
     End Sub
 
     Private Sub button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button7.Click
+        Try
         Dim ObjCommand As New SqlClient.SqlCommand
         ObjCommand.CommandType = CommandType.StoredProcedure
         ObjCommand.CommandText = "SearchBookReservation"
@@ -346,24 +359,28 @@ Public Class ReservationBook
         Else
             MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
         End If
+        Catch ex As Exception
+            ObjConnection.Close()
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     ''' <summary>
     ''' The professor's ID and names go into the same student parameters of InsertReservation. The
-    ''' professor tab is cleared afterwards regardless of the result.
+    ''' professor tab is cleared afterwards when the insert succeeded.
     ''' </summary>
     Private Sub button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button3.Click
         If InsertReservation(TxtBookIDP.Text, TxtBookNameP.Text, _
                     TxtBookWriteByP.Text, TxtBookDateP.Text, TxtPID.Text, TxtPName.Text, TxtPFamily.Text) Then
             GridBind()
+            TxtBookIDP.Text = ""
+            TxtBookNameP.Text = ""
+            TxtBookWriteByP.Text = ""
+            TxtBookDateP.Text = ""
+            TxtPID.Text = ""
+            TxtPName.Text = ""
+            TxtPFamily.Text = ""
         End If
-        TxtBookIDP.Text = ""
-        TxtBookNameP.Text = ""
-        TxtBookWriteByP.Text = ""
-        TxtBookDateP.Text = ""
-        TxtPID.Text = ""
-        TxtPName.Text = ""
-        TxtPFamily.Text = ""
     End Sub
 
     Private Sub button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles button2.Click
