@@ -32,10 +32,13 @@ Public Class SearchProfessort
             Dim da As New SqlDataAdapter
             da.SelectCommand = ObjCommand
             ObjConnection.Open()
-            ' This runs the procedure once; da.Fill below runs it again and opens and closes the
-            ' closed connection itself.
-            ObjCommand.ExecuteNonQuery()
-            ObjConnection.Close()
+            Try
+                ' This runs the procedure once; da.Fill below runs it again and opens and closes the
+                ' closed connection itself.
+                ObjCommand.ExecuteNonQuery()
+            Finally
+                ObjConnection.Close()
+            End Try
             'پر کردن مجدد یک جدول با اطلاعات کلی 
             ObjTable = New DataTable
             da.Fill(ObjTable)
@@ -51,6 +54,13 @@ Public Class SearchProfessort
                 TxtPersonsPhone.Text = ObjTable.Rows(0).Item("ProfessorPhone").ToString
                 TxtPersonsAddress.Text = ObjTable.Rows(0).Item("ProfessorAddress").ToString
             Else
+                TxtPersonsName.Text = ""
+                TxtPersonsFamily.Text = ""
+                TxtPersonsBerth.Text = ""
+                TxtPersonsSex.Text = ""
+                TxtPersonsnalityID.Text = ""
+                TxtPersonsPhone.Text = ""
+                TxtPersonsAddress.Text = ""
                 MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
             End If
             ' True means no exception occurred, even when no professor matched the code.
