@@ -60,6 +60,13 @@ Public Class SearchStudent
                 TxtPersonsPhone.Text = ObjTable.Rows(0)("StudentPhone").ToString
                 TxtPersonsAddress.Text = ObjTable.Rows(0)("StudentAddress").ToString
             Else 'ار نا موجود بود
+                TxtPersonsName.Text = ""
+                TxtPersonsFamily.Text = ""
+                TxtPersonsBerth.Text = ""
+                TxtPersonsSex.Text = ""
+                TxtPersonsnalityID.Text = ""
+                TxtPersonsPhone.Text = ""
+                TxtPersonsAddress.Text = ""
                 MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
                 ' An unknown code also returns True. False comes only from the Catch, and the
                 ' click handler ignores the result either way.
@@ -67,6 +74,7 @@ Public Class SearchStudent
             End If
             Return (True)
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return (False)
         End Try
