@@ -57,6 +57,7 @@ Public Class login
 
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
