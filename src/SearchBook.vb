@@ -32,6 +32,11 @@ Public Class SearchBook
                 TxtBookDescription.Text = ObjTable.Rows(0).Item("BookDescription").ToString
                 TxtISBN.Text = ObjTable.Rows(0).Item("BookISBN").ToString
             Else
+                TxtBookName.Text = ""
+                TxtBookWriteBy.Text = ""
+                TxtBookDate.Text = ""
+                TxtBookDescription.Text = ""
+                TxtISBN.Text = ""
                 MessageBox.Show("کد مورد نظر شما صحیح نمی باشد", "هشدار")
             End If
             Return True
