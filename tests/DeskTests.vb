@@ -97,18 +97,18 @@ Module DeskTests
         Await CloseScreen(f)
     End Function
 
-    ''' <summary>Looks a code up on a search screen; the name box it fills, or the warning it shows.</summary>
+    ''' <summary>Looks a code up on a search screen; the name box it fills, or for no name the warning it shows.</summary>
     Private Async Function Search(ByVal f As Form, ByVal codeBox As String, ByVal button As String, ByVal code As String, ByVal nameBox As String, ByVal name As String) As Task(Of String)
         Type(f, codeBox, code)
         Press(f, button)
-        If Await Until(Function() Box(f, nameBox).Text = name) Then Return name
+        If name <> "" AndAlso Await Until(Function() Box(f, nameBox).Text = name) Then Return name
         Return Await Message()
     End Function
 
     Private Async Function Searches() As Task
         Dim f As Form = Await Open(Keys.F6, "SearchStudent")
         Check("SearchStudent finds the student by code", Await Search(f, "TxtPersonsID", "BtnUpdate", "1", "TxtPersonsName", "علی") = "علی" AndAlso Box(f, "TxtPersonsAddress").Text = "تهران")
-        Check("SearchStudent warns of an unknown code", Await Search(f, "TxtPersonsID", "BtnUpdate", "9", "TxtPersonsName", "") = Unknown)
+        Check("SearchStudent warns of an unknown code and clears the last student", Await Search(f, "TxtPersonsID", "BtnUpdate", "9", "TxtPersonsName", "") = Unknown AndAlso Box(f, "TxtPersonsAddress").Text = "")
         Await CloseScreen(f)
 
         f = Await Open(Keys.F7, "SearchProfessort")

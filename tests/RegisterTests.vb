@@ -51,7 +51,11 @@ Module RegisterTests
         FillPerson(f, "1", "حسن")
         Press(f, "BtnSave")
         Dim warning As String = Await Message()
-        Check(screenName & " warns of a repeated code and stores nothing", warning = "این کد تکراری است." AndAlso Codes(f, "dataGridView1").Length = 2 AndAlso CStr(Cell(f, "dataGridView1", "1", nameColumn).Value) = firstName, warning)
+        Check(screenName & " warns of a repeated code, stores nothing and keeps what was typed", warning = "این کد تکراری است." AndAlso Codes(f, "dataGridView1").Length = 2 AndAlso CStr(Cell(f, "dataGridView1", "1", nameColumn).Value) = firstName AndAlso Box(f, "TxtPersonsName").Text = "حسن", warning)
+        FillPerson(f, "3", "حسن")
+        CType(Box(f, "pictureBox1"), PictureBox).Image = Nothing
+        Press(f, "BtnSave")
+        Check(screenName & " refuses a person without a photo with a message", Await Message() IsNot Nothing AndAlso Codes(f, "dataGridView1").Length = 2)
 
         DoubleClickRow(f, "dataGridView1", "2")
         Check(screenName & " shows a double-clicked person", Await Until(Function() Box(f, "TxtPersonsName").Text = "رضا" AndAlso Box(f, "TxtPersonsAddress").Text = "تهران"))
@@ -131,8 +135,10 @@ Module RegisterTests
 
         DoubleClickRow(f, "dataGridView1", "B2")
         Await Until(Function() Box(f, "TxtBookName").Text = "بوستان")
+        DoubleClickRow(f, "dataGridView2", "G1")
+        Await Until(Function() Box(f, "title").Text = "رمان")
         Press(f, "BtnDelete")
-        Check("RegisterBook deletes the book", Await Until(Function() Codes(f, "dataGridView1").SequenceEqual({"B1"})))
+        Check("RegisterBook deletes the double-clicked book after a group was picked", Await Until(Function() Codes(f, "dataGridView1").SequenceEqual({"B1"})))
         Await CloseScreen(f)
     End Function
 
