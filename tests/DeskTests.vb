@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 7 to 14: reservations, loans, returns and searches, each opened from the main window, on
+''' Reservations, loans, returns and searches, each opened from the main window, on
 ''' the student 1 (علی), the professor 1 (مریم) and the book B1 that the register tests stored.
 ''' </summary>
 Module DeskTests

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Jobs 15 to 18: the four lists, each opened from the main window and shown by its report's
+''' The four lists, each opened from the main window and shown by its report's
 ''' viewer, and the report screen, which lists the books as ListFullBook does.
 ''' </summary>
 Module ListTests

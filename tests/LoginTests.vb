@@ -1,4 +1,4 @@
-''' <summary>Job 1: the login screen, against the user that a new database holds.</summary>
+''' <summary>The login screen, against the user that a new database holds.</summary>
 Module LoginTests
 
     Public Async Function Run() As Task

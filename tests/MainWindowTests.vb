@@ -1,4 +1,4 @@
-''' <summary>Job 2: the main window opens each screen by its menu item's shortcut key.</summary>
+''' <summary>The main window opens each screen by its menu item's shortcut key.</summary>
 Module MainWindowTests
 
     Private ReadOnly Shortcuts As New Dictionary(Of Keys, String) From {

@@ -1,7 +1,7 @@
 Imports System.Drawing
 
 ''' <summary>
-''' Jobs 3 to 6: the registers of students, professors, book groups and books, each opened from
+''' The registers of students, professors, book groups and books, each opened from
 ''' the main window. Each leaves its first row stored for the desk and the lists: student and
 ''' professor 1 (named علی and مریم), group G1 and book B1.
 ''' </summary>
