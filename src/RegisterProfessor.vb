@@ -115,14 +115,14 @@ Public Partial Class RegisterProfessor
             ObjComm.CommandText = "ShowDataProfessor"
             ObjComm.Connection = ObjConnection
             ObjComm.Parameters.AddWithValue("@IDProfessor", IDProfessor)
-            Dim objadport As New SqlDataAdapter
-            objadport.SelectCommand = ObjComm
+            Dim objAdapter As New SqlDataAdapter
+            objAdapter.SelectCommand = ObjComm
             ObjConnection.Open()
             ObjComm.ExecuteNonQuery()
             ObjConnection.Close()
             ' Fill opens the closed connection by itself and closes it again afterwards.
             ObjTable = New DataTable
-            objadport.Fill(ObjTable)
+            objAdapter.Fill(ObjTable)
             Return True
         Catch ex As System.Exception
             MessageBox.Show(ex.Message)
@@ -138,15 +138,15 @@ Public Partial Class RegisterProfessor
             ObjCommand.CommandType = CommandType.StoredProcedure
             ObjCommand.CommandText = "SelectProfessor"
             ObjCommand.Connection = ObjConnection
-            Dim objadport As New SqlDataAdapter
-            objadport.SelectCommand = ObjCommand
+            Dim objAdapter As New SqlDataAdapter
+            objAdapter.SelectCommand = ObjCommand
             ObjConnection.Open()
             ObjCommand.ExecuteNonQuery()
             ObjConnection.Close()
             ' This local table hides the ObjTable field, so rebinding the grid never replaces what
             ' ShowDataProfessor loaded.
             Dim ObjTable As New DataTable
-            objadport.Fill(ObjTable)
+            objAdapter.Fill(ObjTable)
             ' Set before DataSource so no extra columns are generated. The designer columns bind
             ' by DataPropertyName, and the picture column binds to "img".
             dataGridView1.AutoGenerateColumns = False
@@ -199,8 +199,8 @@ Public Partial Class RegisterProfessor
     End Sub
 
     Private Sub BtnDelete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDelete.Click
-        Dim j As DialogResult = MessageBox.Show("آیا مطمئن هستید", "خطا", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
-        If j = System.Windows.Forms.DialogResult.No Then
+        Dim answer As DialogResult = MessageBox.Show("آیا مطمئن هستید", "خطا", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
+        If answer = System.Windows.Forms.DialogResult.No Then
             Return
         End If
         If (DeleteProfessor(Pid)) Then
