@@ -44,11 +44,8 @@ Public Class FormReciveBookProfessor
             objAdapter.SelectCommand = ObjCommand
 
             ObjConnection.Open()
-            Try
-                ObjCommand.ExecuteNonQuery()
-            Finally
-                ObjConnection.Close()
-            End Try
+            ObjCommand.ExecuteNonQuery()
+            ObjConnection.Close()
             ' A new table is created on each lookup, so rows from an earlier search are not mixed
             ' in.
             ObjTable = New DataTable
@@ -74,6 +71,7 @@ Public Class FormReciveBookProfessor
             End If
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -91,13 +89,11 @@ Public Class FormReciveBookProfessor
             Cmd.Parameters.AddWithValue("@BookID", TxtBookID.Text)
             Cmd.Connection = ObjConnection
             ObjConnection.Open()
-            Try
-                Cmd.ExecuteNonQuery()
-            Finally
-                ObjConnection.Close()
-            End Try
+            Cmd.ExecuteNonQuery()
+            ObjConnection.Close()
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try
@@ -113,15 +109,13 @@ Public Class FormReciveBookProfessor
             ObjAdapter.SelectCommand = ObjCommand
 
             ObjConnection.Open()
-            Try
-                ObjCommand.ExecuteNonQuery()
-            Finally
-                ObjConnection.Close()
-            End Try
+            ObjCommand.ExecuteNonQuery()
+            ObjConnection.Close()
             Dim ObjTable As New DataTable
             ObjAdapter.Fill(ObjTable)
             Return True
         Catch ex As Exception
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try

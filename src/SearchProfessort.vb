@@ -32,13 +32,10 @@ Public Class SearchProfessort
             Dim da As New SqlDataAdapter
             da.SelectCommand = ObjCommand
             ObjConnection.Open()
-            Try
-                ' This runs the procedure once; da.Fill below runs it again and opens and closes the
-                ' closed connection itself.
-                ObjCommand.ExecuteNonQuery()
-            Finally
-                ObjConnection.Close()
-            End Try
+            ' This runs the procedure once; da.Fill below runs it again and opens and closes the
+            ' closed connection itself.
+            ObjCommand.ExecuteNonQuery()
+            ObjConnection.Close()
             'پر کردن مجدد یک جدول با اطلاعات کلی 
             ObjTable = New DataTable
             da.Fill(ObjTable)
@@ -67,6 +64,7 @@ Public Class SearchProfessort
             Return True
         Catch ex As Exception
             ' Any database or column-name error is shown as its message, and False is returned.
+            ObjConnection.Close()
             MessageBox.Show(ex.Message)
             Return False
         End Try

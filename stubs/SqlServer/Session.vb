@@ -131,7 +131,7 @@ Class Session
             WriteResult(answer, result)
             Done(answer, &HFD, DoneCount, result.Affected)
         Catch ex As Exception
-            WriteError(answer, ex, "")
+            WriteError(answer, ex.Message, "")
             Done(answer, &HFD, DoneError, 0)
         End Try
         Return answer
@@ -156,7 +156,7 @@ Class Session
             answer.Write({&H79, 0, 0, 0, 0}, 0, 5)
             Done(answer, &HFE, 0, 0)
         Catch ex As Exception
-            WriteError(answer, ex, name)
+            WriteError(answer, ex.Message, name)
             Done(answer, &HFE, DoneError, 0)
         End Try
         Return answer
@@ -223,8 +223,7 @@ Class Session
     ' ERROR: state 1, class 16, so that SqlClient raises a SqlException with the text. A repeated
     ' key (every unique column of the schema is a primary key) has SQL Server's number for a
     ' primary key violation, 2627; any other failure has 50000.
-    Private Shared Sub WriteError(ByVal answer As MemoryStream, ByVal failure As Exception, ByVal procedure As String)
-        Dim text As String = failure.Message
+    Private Shared Sub WriteError(ByVal answer As MemoryStream, ByVal text As String, ByVal procedure As String)
         Dim w As New BinaryWriter(answer, Encoding.Unicode)
         Dim server As String = "127.0.0.1"
         w.Write(CByte(&HAA))
